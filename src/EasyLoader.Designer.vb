@@ -1,0 +1,156 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Class EasyLoader
+    Inherits System.Windows.Forms.Form
+#Region "Windows フォーム デザイナで生成されたコード "
+    'フォームは Dispose をオーバーライドしてコンポーネント一覧をクリーンアップします。
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not components Is Nothing Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows フォーム デザイナで必要です。
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents FileMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents ExitMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents SetUpMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents COMMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents ExecMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents DownLoadMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents DelMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents HelpMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents AboutMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
+    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem4 As System.Windows.Forms.MenuItem
+
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(EasyLoader))
+        Me.FileMenuItem = New System.Windows.Forms.MenuItem()
+        Me.ExitMenuItem = New System.Windows.Forms.MenuItem()
+        Me.SetUpMenuItem = New System.Windows.Forms.MenuItem()
+        Me.COMMenuItem = New System.Windows.Forms.MenuItem()
+        Me.MenuItem2 = New System.Windows.Forms.MenuItem()
+        Me.ExecMenuItem = New System.Windows.Forms.MenuItem()
+        Me.DownLoadMenuItem = New System.Windows.Forms.MenuItem()
+        Me.DelMenuItem = New System.Windows.Forms.MenuItem()
+        Me.MenuItem1 = New System.Windows.Forms.MenuItem()
+        Me.HelpMenuItem = New System.Windows.Forms.MenuItem()
+        Me.AboutMenuItem = New System.Windows.Forms.MenuItem()
+        Me.MainMenu1 = New System.Windows.Forms.MainMenu()
+        Me.MenuItem3 = New System.Windows.Forms.MenuItem()
+        Me.MenuItem4 = New System.Windows.Forms.MenuItem()
+        '
+        'FileMenuItem
+        '
+        Me.FileMenuItem.Index = 0
+        Me.FileMenuItem.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.ExitMenuItem})
+        Me.FileMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlF
+        Me.FileMenuItem.ShowShortcut = False
+        Me.FileMenuItem.Text = "ファィル(&F)"
+        '
+        'ExitMenuItem
+        '
+        Me.ExitMenuItem.Index = 0
+        Me.ExitMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlX
+        Me.ExitMenuItem.ShowShortcut = False
+        Me.ExitMenuItem.Text = "終了(&X)"
+        '
+        'SetUpMenuItem
+        '
+        Me.SetUpMenuItem.Index = 1
+        Me.SetUpMenuItem.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.COMMenuItem, Me.MenuItem2})
+        Me.SetUpMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlS
+        Me.SetUpMenuItem.Text = "設定(&S)"
+        '
+        'COMMenuItem
+        '
+        Me.COMMenuItem.Index = 0
+        Me.COMMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlC
+        Me.COMMenuItem.ShowShortcut = False
+        Me.COMMenuItem.Text = "COMポート選択(&C)"
+        '
+        'MenuItem2
+        '
+        Me.MenuItem2.Index = 1
+        Me.MenuItem2.Shortcut = System.Windows.Forms.Shortcut.CtrlT
+        Me.MenuItem2.ShowShortcut = False
+        Me.MenuItem2.Text = "PT630時刻設定(&T)"
+        '
+        'ExecMenuItem
+        '
+        Me.ExecMenuItem.Index = 2
+        Me.ExecMenuItem.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.DownLoadMenuItem, Me.DelMenuItem, Me.MenuItem1})
+        Me.ExecMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlE
+        Me.ExecMenuItem.ShowShortcut = False
+        Me.ExecMenuItem.Text = "実行(&E)"
+        '
+        'DownLoadMenuItem
+        '
+        Me.DownLoadMenuItem.Index = 0
+        Me.DownLoadMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlD
+        Me.DownLoadMenuItem.ShowShortcut = False
+        Me.DownLoadMenuItem.Text = "PT630よりファイル読み込み(&D)"
+        '
+        'DelMenuItem
+        '
+        Me.DelMenuItem.Index = 1
+        Me.DelMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlE
+        Me.DelMenuItem.ShowShortcut = False
+        Me.DelMenuItem.Text = "PT630のファイル削除(&E)"
+        '
+        'MenuItem1
+        '
+        Me.MenuItem1.Index = 2
+        Me.MenuItem1.Shortcut = System.Windows.Forms.Shortcut.CtrlD
+        Me.MenuItem1.ShowShortcut = False
+        Me.MenuItem1.Text = "PT630へファイル送信(&D)"
+        '
+        'HelpMenuItem
+        '
+        Me.HelpMenuItem.Index = 4
+        Me.HelpMenuItem.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.AboutMenuItem})
+        Me.HelpMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlH
+        Me.HelpMenuItem.ShowShortcut = False
+        Me.HelpMenuItem.Text = "ヘルプ(&H)"
+        '
+        'AboutMenuItem
+        '
+        Me.AboutMenuItem.Index = 0
+        Me.AboutMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlA
+        Me.AboutMenuItem.ShowShortcut = False
+        Me.AboutMenuItem.Text = "バージョン(&A)"
+        '
+        'MainMenu1
+        '
+        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.FileMenuItem, Me.SetUpMenuItem, Me.ExecMenuItem, Me.MenuItem3, Me.HelpMenuItem})
+        '
+        'MenuItem3
+        '
+        Me.MenuItem3.Index = 3
+        Me.MenuItem3.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem4})
+        Me.MenuItem3.Text = "ツール(&T)"
+        '
+        'MenuItem4
+        '
+        Me.MenuItem4.Index = 0
+        Me.MenuItem4.Shortcut = System.Windows.Forms.Shortcut.CtrlE
+        Me.MenuItem4.ShowShortcut = False
+        Me.MenuItem4.Text = "EXCELを開く(&E)"
+        '
+        'EasyLoader
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 12)
+        Me.ClientSize = New System.Drawing.Size(344, 156)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Menu = Me.MainMenu1
+        Me.Name = "EasyLoader"
+        Me.Text = "EasyLoader  V1.0"
+
+    End Sub
+#End Region 
+End Class

@@ -1,0 +1,85 @@
+Imports System.IO
+Public Class SetTime
+    Inherits System.Windows.Forms.Form
+
+
+    ''' <summary>
+    ''' Set only when the port address selection changes, so it stays empty if the default "A" is
+    ''' never changed.
+    ''' </summary>
+    Private Pt_addr As String
+
+#Region " Windows フォーム デザイナで生成されたコード "
+
+    Public Sub New()
+        MyBase.New()
+
+        'この呼び出しは Windows フォーム デザイナで必要です。
+        InitializeComponent()
+
+    End Sub
+
+#End Region
+
+
+    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Run.Click
+        Dim st As String
+        st = "SETTIME"
+        Dim fs As FileStream = File.OpenWrite("c:\$settime.txt")
+        Dim sw As New StreamWriter(fs)
+
+        sw.WriteLine(st)
+
+        sw.Flush()
+
+        ' The batch file must be flushed and closed before PTCOMM starts, so the tool reads the
+        ' complete command.
+        sw.Close()
+        fs.Close()
+        Process1.StartInfo.FileName = "PTCOMM"
+        Process1.StartInfo.Arguments = "/Exit /comport:" + comptno + " /ptaddr:" + Pt_addr + " /BATCH:c:\$settime.txt"
+        Process1.Start()
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Runs on the form's thread because Process1 has SynchronizingObject set to this form, so
+    ''' statustext may be updated directly.
+    ''' </summary>
+    Private Sub Process1_Exited(ByVal sender As Object, ByVal e As System.EventArgs) Handles Process1.Exited
+        Dim fs As New StreamReader("c:\$jgp.sts", System.Text.Encoding.Default)
+        Dim result As String
+        result = fs.ReadToEnd()
+        If result.IndexOf("SUCCESS") = -1 Then
+            statustext.Text = "失敗しました"
+        Else
+            statustext.Text = "成功しました"
+        End If
+        fs.Close()
+    End Sub
+
+    Private Sub PortAdress_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PortAdress.SelectedIndexChanged
+        Pt_addr = PortAdress.Text
+
+
+    End Sub
+
+    Private Sub DateTimeNow_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimeNow.TextChanged
+
+    End Sub
+
+    Private Sub SetTime_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        DateTimeNow.Text = CStr(Now())
+    End Sub
+
+
+End Class

@@ -1,0 +1,78 @@
+Option Strict Off
+
+Public Class download
+
+#Region " Windows フォーム デザイナで生成されたコード "
+
+    Public Sub New()
+        MyBase.New()
+
+        'Windows フォーム デザイナでは、この呼び出しが必要です。
+        InitializeComponent()
+    End Sub
+
+#End Region
+
+    Dim Pt_addr As String
+    Dim Pc_file_name As String
+    Dim destdir As String
+
+    Private Sub ref_file_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ref_file.Click
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            PC_file_Text.Text = OpenFileDialog1.FileName
+            ' If refused, the box shows the new path but Pc_file_name keeps the last accepted one.
+            If PC_file_Text.Text.IndexOf(" ") = -1 Then
+                Pc_file_name = PC_file_Text.Text
+            Else
+                MessageBox.Show("パス名にスペースのあるフォルダは指定できません。ファイルの保存先を変更してから再試行してください。", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
+        End If
+    End Sub
+
+    Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
+    End Sub
+
+    Private Sub download_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+
+
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PortAddress.SelectedIndexChanged
+        Pt_addr = PortAddress.Text
+    End Sub
+
+    Private Sub Run_dl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Run_dl.Click
+        ' Typing into the combo box does not raise SelectedIndexChanged, so read it again here.
+        Pt_addr = PortAddress.Text
+        Process1.StartInfo.FileName = "PTCOMM"
+        ' Parts are joined by spaces without quotes, hence the rule that the path has no spaces.
+        Process1.StartInfo.Arguments = "/Exit /comport:" & Module1.comptno & " /ptaddr:" & Pt_addr & " /download:" & Pc_file_name
+
+        Process1.Start()
+
+    End Sub
+
+    ''' <summary>
+    ''' SynchronizingObject is the form, so this runs on the UI thread and may set statustext.
+    ''' </summary>
+    Private Sub Process1_Exited(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Process1.Exited
+        Dim sr As New System.IO.StreamReader("c:\$jgp.sts", System.Text.Encoding.Default)
+        Dim body As String = sr.ReadToEnd()
+
+        ' Only text containing "SUCCESS", case-sensitive, means success; an empty file means
+        ' failure.
+        If body.IndexOf("SUCCESS") = -1 Then
+            statustext.Text = "失敗しました"
+        Else
+            statustext.Text = "成功しました"
+        End If
+        sr.Close()
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+
+
+End Class
