@@ -4,8 +4,8 @@ Public Class SetTime
 
 
     ''' <summary>
-    ''' Set only when the port address selection changes, so it stays empty if the default "A" is
-    ''' never changed.
+    ''' Set when the port address selection changes and again when 実行 is clicked, so the default
+    ''' "A" is sent too.
     ''' </summary>
     Private Pt_addr As String
 
@@ -31,6 +31,7 @@ Public Class SetTime
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Run.Click
+        Pt_addr = PortAdress.Text
         Dim st As String
         st = "SETTIME"
         Dim fs As FileStream = File.OpenWrite("c:\$settime.txt")
@@ -78,6 +79,10 @@ Public Class SetTime
     End Sub
 
     Private Sub SetTime_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        DateTimeNow.Text = CStr(Now())
+    End Sub
+
+    Private Sub Timer1_Elapsed(ByVal sender As Object, ByVal e As System.Timers.ElapsedEventArgs) Handles Timer1.Elapsed
         DateTimeNow.Text = CStr(Now())
     End Sub
 

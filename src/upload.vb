@@ -17,10 +17,11 @@ Public Class upload
     Dim Pt_addr, Pt_file_name, destdir As String
 
     Private Sub PT630File_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PT630File.TextChanged
-
+        Pt_file_name = PT630File.Text
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Xfer_button.Click
+        Pt_addr = PortAdress.Text
         Process1.StartInfo.FileName = "PTCOMM"
         ' Values are joined with single spaces and no quoting.
         Process1.StartInfo.Arguments = "/Exit /comport:" & comptno & " /ptaddr:" & Pt_addr & " /destdir:" & destdir & " /upload:" & Pt_file_name
@@ -33,7 +34,7 @@ Public Class upload
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveFileTextBox.TextChanged
-        Pt_file_name = PT630File.Text
+        destdir = saveFileTextBox.Text
     End Sub
 
     Private Sub RefButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefButton.Click
