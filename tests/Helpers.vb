@@ -6,7 +6,7 @@ Module Helpers
 
     ''' <summary>Gives the stand-in an empty terminal and returns the folder of its address A.</summary>
     Function NewTerminal() As String
-        Dim dir = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Dim dir = NewFolder()
         Environment.SetEnvironmentVariable("PT630_DIR", dir)
         Return Directory.CreateDirectory(Path.Combine(dir, "A")).FullName
     End Function
@@ -36,16 +36,32 @@ Module Helpers
         tm.Start()
     End Sub
 
+    ''' <summary>Clicks button to show dialog and accepts it with file chosen.</summary>
+    Sub Choose(dialog As FileDialog, file As String, button As Button)
+        dialog.FileName = file
+        OnDialog(Of Form)(Sub(f) f.AcceptButton.PerformClick(), "DialogForm")
+        button.PerformClick()
+    End Sub
+
+    ''' <summary>Pumps the message loop until done, for at most 10 seconds.</summary>
+    Sub WaitUntil(done As Func(Of Boolean))
+        Dim until = Now.AddSeconds(10)
+        Do Until done() OrElse Now > until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
     ''' <summary>Clicks a form's transfer button and returns the status PTCOMM's end shows.</summary>
     Function Transfer(button As Button, status As TextBox) As String
         status.Text = ""
         button.PerformClick()
-        Dim until = Now.AddSeconds(10)
-        Do While status.Text = "" AndAlso Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop
+        WaitUntil(Function() status.Text <> "")
         Return status.Text
+    End Function
+
+    Function NewFolder() As String
+        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
     End Function
 
 End Module

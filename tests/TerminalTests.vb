@@ -20,4 +20,72 @@ Public Class TerminalTests
         End Using
     End Sub
 
+    <Fact>
+    Sub ReadCopiesATerminalFileIntoTheFolderAndFailsOnAMissingOne()
+        IO.File.WriteAllText(Path.Combine(NewTerminal(), "DATA.DAT"), "x")
+        Dim folder = NewFolder()
+        Using main = StartMain()
+            Dim held = "", missing = ""
+            OnDialog(Of upload)(Sub(d)
+                                    d.saveFileTextBox.Text = folder
+                                    d.PT630File.Text = "DATA.DAT"
+                                    held = Transfer(d.Xfer_button, d.StatusText)
+                                    d.PT630File.Text = "NONE.DAT"
+                                    missing = Transfer(d.Xfer_button, d.StatusText)
+                                    d.cansel_button.PerformClick()
+                                End Sub)
+            main.DownLoadMenuItem.PerformClick()
+            Assert.Equal("成功しました", held)
+            Assert.True(IO.File.Exists(Path.Combine(folder, "DATA.DAT")))
+            Assert.Equal("失敗しました", missing)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub SendPutsAChosenFileOnTheTerminalAndRefusesAPathWithASpace()
+        Dim term = NewTerminal()
+        Dim spaced = Path.Combine(Directory.CreateDirectory(Path.Combine(NewFolder(), "My Documents")).FullName, "SPACE.DAT")
+        Dim good = Path.Combine(NewFolder(), "SEND.DAT")
+        IO.File.WriteAllText(spaced, "x")
+        IO.File.WriteAllText(good, "x")
+        Using main = StartMain()
+            Dim caption = "", refused = "", sent = ""
+            OnDialog(Of download)(Sub(d)
+                                      OnDialog(Of Form)(Sub(m)
+                                                            caption = m.Text
+                                                            m.AcceptButton.PerformClick()
+                                                        End Sub, "MessageBoxForm")
+                                      Choose(d.OpenFileDialog1, spaced, d.ref_file)
+                                      refused = Transfer(d.Run_dl, d.statustext)
+                                      Choose(d.OpenFileDialog1, good, d.ref_file)
+                                      sent = Transfer(d.Run_dl, d.statustext)
+                                      d.Button1.PerformClick()
+                                  End Sub)
+            main.MenuItem1.PerformClick()
+            Assert.Equal("エラー", caption)
+            Assert.Equal("失敗しました", refused)
+            Assert.Equal("成功しました", sent)
+            Assert.Equal({Path.Combine(term, "SEND.DAT")}, Directory.GetFiles(term))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub SetTimeSetsTheTerminalClockWhileTheDialogsTimeMovesOn()
+        Dim clock = Path.Combine(NewTerminal(), "CLOCK")
+        Using main = StartMain()
+            Dim status = "", first = "", later = ""
+            OnDialog(Of SetTime)(Sub(d)
+                                     first = d.DateTimeNow.Text
+                                     status = Transfer(d.Run, d.statustext)
+                                     WaitUntil(Function() d.DateTimeNow.Text <> first)
+                                     later = d.DateTimeNow.Text
+                                     d.Button2.PerformClick()
+                                 End Sub)
+            main.MenuItem2.PerformClick()
+            Assert.Equal("成功しました", status)
+            Assert.True(IO.File.Exists(clock))
+            Assert.NotEqual(first, later)
+        End Using
+    End Sub
+
 End Class
