@@ -27,6 +27,7 @@
     Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem4 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem5 As System.Windows.Forms.MenuItem
 
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(EasyLoader))
@@ -44,6 +45,7 @@
         Me.MainMenu1 = New System.Windows.Forms.MainMenu()
         Me.MenuItem3 = New System.Windows.Forms.MenuItem()
         Me.MenuItem4 = New System.Windows.Forms.MenuItem()
+        Me.MenuItem5 = New System.Windows.Forms.MenuItem()
         '
         'FileMenuItem
         '
@@ -132,7 +134,7 @@
         'MenuItem3
         '
         Me.MenuItem3.Index = 3
-        Me.MenuItem3.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem4})
+        Me.MenuItem3.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem4, Me.MenuItem5})
         Me.MenuItem3.Text = "ツール(&T)"
         '
         'MenuItem4
@@ -141,6 +143,11 @@
         Me.MenuItem4.Shortcut = System.Windows.Forms.Shortcut.CtrlE
         Me.MenuItem4.ShowShortcut = False
         Me.MenuItem4.Text = "EXCELを開く(&E)"
+        '
+        'MenuItem5
+        '
+        Me.MenuItem5.Index = 1
+        Me.MenuItem5.Text = "EXCELファイルを実行(&R)"
         '
         'EasyLoader
         '

@@ -77,4 +77,9 @@ Public Class EasyLoader
         ' Shell returns without waiting, and throws if no file exists at this fixed path.
         Shell("C:\Program Files\Microsoft Office\OFFICE11\EXCEL.EXE", AppWinStyle.NormalFocus)
     End Sub
+
+    Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem5.Click
+        Dim DS As New RunExcel
+        DS.ShowDialog()
+    End Sub
 End Class
