@@ -36,7 +36,7 @@ Module Helpers
         tm.Start()
     End Sub
 
-    ''' <summary>Clicks button to show dialog and accepts it with file chosen.</summary>
+    ''' <summary>Clicks button, which shows dialog, and accepts the dialog with file chosen.</summary>
     Sub Choose(dialog As FileDialog, file As String, button As Button)
         dialog.FileName = file
         OnDialog(Of Form)(Sub(f) f.AcceptButton.PerformClick(), "DialogForm")
