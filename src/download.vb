@@ -20,7 +20,7 @@ Public Class download
     Private Sub ref_file_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ref_file.Click
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             PC_file_Text.Text = OpenFileDialog1.FileName
-            ' If refused, the box shows the new path but Pc_file_name keeps the last accepted one.
+            ' If refused, the box still shows the new path, and データ転送 sends the path the box shows.
             If PC_file_Text.Text.IndexOf(" ") = -1 Then
                 Pc_file_name = PC_file_Text.Text
             Else
@@ -44,10 +44,14 @@ Public Class download
     Private Sub Run_dl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Run_dl.Click
         ' Typing into the combo box does not raise SelectedIndexChanged, so read it again here.
         Pt_addr = PortAddress.Text
+        ' The path may be typed into its box as well, so read it here too.
+        Pc_file_name = PC_file_Text.Text
         Process1.StartInfo.FileName = "PTCOMM"
-        ' Parts are joined by spaces without quotes, hence the rule that the path has no spaces.
-        Process1.StartInfo.Arguments = "/Exit /comport:" & Module1.comptno & " /ptaddr:" & Pt_addr & " /download:" & Pc_file_name
+        ' Parts are joined by spaces; the path is quoted, so a path with spaces stays one part.
+        Process1.StartInfo.Arguments = "/Exit /comport:" & Module1.comptno & " /ptaddr:" & Pt_addr & " /download:""" & Pc_file_name & """"
 
+        ' A status file left by an earlier call must not be read as this call's result.
+        System.IO.File.Delete("c:\$jgp.sts")
         Process1.Start()
 
     End Sub
@@ -56,17 +60,21 @@ Public Class download
     ''' SynchronizingObject is the form, so this runs on the UI thread and may set statustext.
     ''' </summary>
     Private Sub Process1_Exited(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Process1.Exited
-        Dim sr As New System.IO.StreamReader("c:\$jgp.sts", System.Text.Encoding.Default)
-        Dim body As String = sr.ReadToEnd()
+        Dim body As String = ""
+        Try
+            Using sr As New System.IO.StreamReader("c:\$jgp.sts", System.Text.Encoding.Default)
+                body = sr.ReadToEnd()
+            End Using
+        Catch ex As System.IO.IOException
+        End Try
 
-        ' Only text containing "SUCCESS", case-sensitive, means success; an empty file means
-        ' failure.
+        ' Only text containing "SUCCESS", case-sensitive, means success; an empty file, or one
+        ' that is missing or cannot be read, means failure.
         If body.IndexOf("SUCCESS") = -1 Then
             statustext.Text = "失敗しました"
         Else
             statustext.Text = "成功しました"
         End If
-        sr.Close()
 
     End Sub
 

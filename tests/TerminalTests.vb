@@ -42,30 +42,30 @@ Public Class TerminalTests
     End Sub
 
     <Fact>
-    Sub SendPutsAChosenFileOnTheTerminalAndRefusesAPathWithASpace()
+    Sub SendPutsTheFileTheBoxShowsOnTheTerminalAndWarnsOfAChosenPathWithASpace()
         Dim term = NewTerminal()
         Dim spaced = Path.Combine(Directory.CreateDirectory(Path.Combine(NewFolder(), "My Documents")).FullName, "SPACE.DAT")
         Dim good = Path.Combine(NewFolder(), "SEND.DAT")
         IO.File.WriteAllText(spaced, "x")
         IO.File.WriteAllText(good, "x")
         Using main = StartMain()
-            Dim caption = "", refused = "", sent = ""
+            Dim caption = "", warned = "", typed = ""
             OnDialog(Of download)(Sub(d)
                                       OnDialog(Of Form)(Sub(m)
                                                             caption = m.Text
                                                             m.AcceptButton.PerformClick()
                                                         End Sub, "MessageBoxForm")
                                       Choose(d.OpenFileDialog1, spaced, d.ref_file)
-                                      refused = Transfer(d.Run_dl, d.statustext)
-                                      Choose(d.OpenFileDialog1, good, d.ref_file)
-                                      sent = Transfer(d.Run_dl, d.statustext)
+                                      warned = Transfer(d.Run_dl, d.statustext)
+                                      d.PC_file_Text.Text = good
+                                      typed = Transfer(d.Run_dl, d.statustext)
                                       d.Button1.PerformClick()
                                   End Sub)
             main.MenuItem1.PerformClick()
             Assert.Equal("エラー", caption)
-            Assert.Equal("失敗しました", refused)
-            Assert.Equal("成功しました", sent)
-            Assert.Equal({Path.Combine(term, "SEND.DAT")}, Directory.GetFiles(term))
+            Assert.Equal("成功しました", warned)
+            Assert.Equal("成功しました", typed)
+            Assert.Equal({Path.Combine(term, "SEND.DAT"), Path.Combine(term, "SPACE.DAT")}, Directory.GetFiles(term).OrderBy(Function(f) f))
         End Using
     End Sub
 
