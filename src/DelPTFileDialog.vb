@@ -11,6 +11,8 @@ Public Class DelPTFileDialog
     Private Sub Del_button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Del_button.Click
         Process1.StartInfo.FileName = "PTCOMM"
         Process1.StartInfo.Arguments = "/Exit /comport:" & comptno & " /ptaddr:" & PortAdress.Text & " /delete:" & PT630File.Text
+        ' A status file left by an earlier call must not be read as this call's result.
+        System.IO.File.Delete("c:\$jgp.sts")
         Process1.Start()
     End Sub
 
@@ -23,13 +25,19 @@ Public Class DelPTFileDialog
     ''' </summary>
     Private Sub Process1_Exited(ByVal sender As Object, ByVal e As System.EventArgs) Handles Process1.Exited
         ' ステータスファイルから結果を取りだす
-        Dim sr As New System.IO.StreamReader("c:\$jgp.sts", System.Text.Encoding.Default)
-        If sr.ReadToEnd().IndexOf("SUCCESS") = -1 Then
+        ' A status file that is missing or cannot be read counts as failure.
+        Dim res As String = ""
+        Try
+            Using sr As New System.IO.StreamReader("c:\$jgp.sts", System.Text.Encoding.Default)
+                res = sr.ReadToEnd()
+            End Using
+        Catch ex As System.IO.IOException
+        End Try
+        If res.IndexOf("SUCCESS") = -1 Then
             StatusText.Text = "失敗しました"
         Else
             StatusText.Text = "成功しました"
         End If
-        sr.Close()
     End Sub
 
 End Class

@@ -47,6 +47,8 @@ Public Class SetTime
         fs.Close()
         Process1.StartInfo.FileName = "PTCOMM"
         Process1.StartInfo.Arguments = "/Exit /comport:" + comptno + " /ptaddr:" + Pt_addr + " /BATCH:c:\$settime.txt"
+        ' A status file left by an earlier call must not be read as this call's result.
+        File.Delete("c:\$jgp.sts")
         Process1.Start()
 
 
@@ -57,15 +59,19 @@ Public Class SetTime
     ''' statustext may be updated directly.
     ''' </summary>
     Private Sub Process1_Exited(ByVal sender As Object, ByVal e As System.EventArgs) Handles Process1.Exited
-        Dim fs As New StreamReader("c:\$jgp.sts", System.Text.Encoding.Default)
-        Dim result As String
-        result = fs.ReadToEnd()
+        Dim result As String = ""
+        ' A status file that is missing or cannot be read counts as failure.
+        Try
+            Using fs As New StreamReader("c:\$jgp.sts", System.Text.Encoding.Default)
+                result = fs.ReadToEnd()
+            End Using
+        Catch ex As IOException
+        End Try
         If result.IndexOf("SUCCESS") = -1 Then
             statustext.Text = "失敗しました"
         Else
             statustext.Text = "成功しました"
         End If
-        fs.Close()
     End Sub
 
     Private Sub PortAdress_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PortAdress.SelectedIndexChanged

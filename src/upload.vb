@@ -23,8 +23,10 @@ Public Class upload
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Xfer_button.Click
         Pt_addr = PortAdress.Text
         Process1.StartInfo.FileName = "PTCOMM"
-        ' Values are joined with single spaces and no quoting.
-        Process1.StartInfo.Arguments = "/Exit /comport:" & comptno & " /ptaddr:" & Pt_addr & " /destdir:" & destdir & " /upload:" & Pt_file_name
+        ' Values are joined with single spaces; the folder is quoted, as its path may hold spaces.
+        Process1.StartInfo.Arguments = "/Exit /comport:" & comptno & " /ptaddr:" & Pt_addr & " /destdir:""" & destdir & """ /upload:" & Pt_file_name
+        ' A status file left by an earlier call must not be read as this call's result.
+        System.IO.File.Delete("c:\$jgp.sts")
         Process1.Start()
     End Sub
 
@@ -85,19 +87,22 @@ Public Class upload
     ''' </summary>
     Private Sub Process1_Exited(ByVal sender As Object, ByVal e As System.EventArgs) Handles Process1.Exited
         ' ステータスファイルから結果を取りだす
-        Dim sr As New System.IO.StreamReader( _
-            "c:\$jgp.sts", _
-            System.Text.Encoding.Default)
-        Dim res As String
-        res = sr.ReadToEnd()
+        Dim res As String = ""
+        Try
+            Using sr As New System.IO.StreamReader( _
+                "c:\$jgp.sts", _
+                System.Text.Encoding.Default)
+                res = sr.ReadToEnd()
+            End Using
+        Catch ex As System.IO.IOException
+        End Try
         ' Any status text without the exact, case-sensitive word SUCCESS counts as failure,
-        ' including an empty file.
+        ' including an empty file and a status file that is missing or cannot be read.
         If res.IndexOf("SUCCESS") = -1 Then
             StatusText.Text = "失敗しました"
         Else
             StatusText.Text = "成功しました"
         End If
-        sr.Close()
     End Sub
 
     Private Sub upload_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -21,23 +21,30 @@ Public Class TerminalTests
     End Sub
 
     <Fact>
-    Sub ReadCopiesATerminalFileIntoTheFolderAndFailsOnAMissingOne()
+    Sub ReadCopiesATerminalFileIntoAFolderWithASpaceAndFailsOnAMissingOneOrNoStatus()
         IO.File.WriteAllText(Path.Combine(NewTerminal(), "DATA.DAT"), "x")
-        Dim folder = NewFolder()
+        Dim folder = Directory.CreateDirectory(Path.Combine(NewFolder(), "My Documents")).FullName
+        ' A PTCOMM that ends without writing its status file.
+        Dim silent = NewFolder(), path0 = Environment.GetEnvironmentVariable("PATH")
+        IO.File.Copy("/bin/true", Path.Combine(silent, "PTCOMM"))
         Using main = StartMain()
-            Dim held = "", missing = ""
+            Dim missing = "", held = "", noStatus = ""
             OnDialog(Of upload)(Sub(d)
                                     d.saveFileTextBox.Text = folder
-                                    d.PT630File.Text = "DATA.DAT"
-                                    held = Transfer(d.Xfer_button, d.StatusText)
                                     d.PT630File.Text = "NONE.DAT"
                                     missing = Transfer(d.Xfer_button, d.StatusText)
+                                    d.PT630File.Text = "DATA.DAT"
+                                    held = Transfer(d.Xfer_button, d.StatusText)
+                                    Environment.SetEnvironmentVariable("PATH", silent & ":" & path0)
+                                    noStatus = Transfer(d.Xfer_button, d.StatusText)
+                                    Environment.SetEnvironmentVariable("PATH", path0)
                                     d.cansel_button.PerformClick()
                                 End Sub)
             main.DownLoadMenuItem.PerformClick()
+            Assert.Equal("失敗しました", missing)
             Assert.Equal("成功しました", held)
             Assert.True(IO.File.Exists(Path.Combine(folder, "DATA.DAT")))
-            Assert.Equal("失敗しました", missing)
+            Assert.Equal("失敗しました", noStatus)
         End Using
     End Sub
 
