@@ -17,13 +17,13 @@ Public Class RunExcel
 
 #End Region
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefFileOpenButton.Click
+    Private Sub RefFileOpenButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefFileOpenButton.Click
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             TextBox1.Text = OpenFileDialog1.FileName
         End If
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The path holds spaces, so it is quoted ahead of the file.
         Shell("""C:\Program Files\Microsoft Office\OFFICE11\EXCEL.EXE"" " & TextBox1.Text, AppWinStyle.NormalFocus)
     End Sub

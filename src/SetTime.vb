@@ -30,7 +30,7 @@ Public Class SetTime
         Me.Close()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Run.Click
+    Private Sub Run_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Run.Click
         Pt_addr = PortAdress.Text
         Dim st As String
         st = "SETTIME"

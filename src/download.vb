@@ -37,7 +37,7 @@ Public Class download
     End Sub
 
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PortAddress.SelectedIndexChanged
+    Private Sub PortAddress_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PortAddress.SelectedIndexChanged
         Pt_addr = PortAddress.Text
     End Sub
 

@@ -20,7 +20,7 @@ Public Class upload
         Pt_file_name = PT630File.Text
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Xfer_button.Click
+    Private Sub Xfer_button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Xfer_button.Click
         Pt_addr = PortAdress.Text
         Process1.StartInfo.FileName = "PTCOMM"
         ' Values are joined with single spaces; the folder is quoted, as its path may hold spaces.
@@ -31,11 +31,11 @@ Public Class upload
     End Sub
 
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cansel_button.Click
+    Private Sub cansel_button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cansel_button.Click
         Me.Close()
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveFileTextBox.TextChanged
+    Private Sub saveFileTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveFileTextBox.TextChanged
         destdir = saveFileTextBox.Text
     End Sub
 
