@@ -23,11 +23,11 @@
     Friend WithEvents HelpMenuItem As System.Windows.Forms.MenuItem
     Friend WithEvents AboutMenuItem As System.Windows.Forms.MenuItem
     Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
-    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem4 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem5 As System.Windows.Forms.MenuItem
+    Friend WithEvents SendMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents SetTimeMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents ToolMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents OpenExcelMenuItem As System.Windows.Forms.MenuItem
+    Friend WithEvents RunExcelMenuItem As System.Windows.Forms.MenuItem
 
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(EasyLoader))
@@ -35,17 +35,17 @@
         Me.ExitMenuItem = New System.Windows.Forms.MenuItem()
         Me.SetUpMenuItem = New System.Windows.Forms.MenuItem()
         Me.COMMenuItem = New System.Windows.Forms.MenuItem()
-        Me.MenuItem2 = New System.Windows.Forms.MenuItem()
+        Me.SetTimeMenuItem = New System.Windows.Forms.MenuItem()
         Me.ExecMenuItem = New System.Windows.Forms.MenuItem()
         Me.DownLoadMenuItem = New System.Windows.Forms.MenuItem()
         Me.DelMenuItem = New System.Windows.Forms.MenuItem()
-        Me.MenuItem1 = New System.Windows.Forms.MenuItem()
+        Me.SendMenuItem = New System.Windows.Forms.MenuItem()
         Me.HelpMenuItem = New System.Windows.Forms.MenuItem()
         Me.AboutMenuItem = New System.Windows.Forms.MenuItem()
         Me.MainMenu1 = New System.Windows.Forms.MainMenu()
-        Me.MenuItem3 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem4 = New System.Windows.Forms.MenuItem()
-        Me.MenuItem5 = New System.Windows.Forms.MenuItem()
+        Me.ToolMenuItem = New System.Windows.Forms.MenuItem()
+        Me.OpenExcelMenuItem = New System.Windows.Forms.MenuItem()
+        Me.RunExcelMenuItem = New System.Windows.Forms.MenuItem()
         '
         'FileMenuItem
         '
@@ -65,7 +65,7 @@
         'SetUpMenuItem
         '
         Me.SetUpMenuItem.Index = 1
-        Me.SetUpMenuItem.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.COMMenuItem, Me.MenuItem2})
+        Me.SetUpMenuItem.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.COMMenuItem, Me.SetTimeMenuItem})
         Me.SetUpMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlS
         Me.SetUpMenuItem.Text = "設定(&S)"
         '
@@ -76,17 +76,17 @@
         Me.COMMenuItem.ShowShortcut = False
         Me.COMMenuItem.Text = "COMポート選択(&C)"
         '
-        'MenuItem2
+        'SetTimeMenuItem
         '
-        Me.MenuItem2.Index = 1
-        Me.MenuItem2.Shortcut = System.Windows.Forms.Shortcut.CtrlT
-        Me.MenuItem2.ShowShortcut = False
-        Me.MenuItem2.Text = "PT630時刻設定(&T)"
+        Me.SetTimeMenuItem.Index = 1
+        Me.SetTimeMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlT
+        Me.SetTimeMenuItem.ShowShortcut = False
+        Me.SetTimeMenuItem.Text = "PT630時刻設定(&T)"
         '
         'ExecMenuItem
         '
         Me.ExecMenuItem.Index = 2
-        Me.ExecMenuItem.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.DownLoadMenuItem, Me.DelMenuItem, Me.MenuItem1})
+        Me.ExecMenuItem.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.DownLoadMenuItem, Me.DelMenuItem, Me.SendMenuItem})
         Me.ExecMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlE
         Me.ExecMenuItem.ShowShortcut = False
         Me.ExecMenuItem.Text = "実行(&E)"
@@ -105,12 +105,12 @@
         Me.DelMenuItem.ShowShortcut = False
         Me.DelMenuItem.Text = "PT630のファイル削除(&E)"
         '
-        'MenuItem1
+        'SendMenuItem
         '
-        Me.MenuItem1.Index = 2
-        Me.MenuItem1.Shortcut = System.Windows.Forms.Shortcut.CtrlD
-        Me.MenuItem1.ShowShortcut = False
-        Me.MenuItem1.Text = "PT630へファイル送信(&D)"
+        Me.SendMenuItem.Index = 2
+        Me.SendMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlD
+        Me.SendMenuItem.ShowShortcut = False
+        Me.SendMenuItem.Text = "PT630へファイル送信(&D)"
         '
         'HelpMenuItem
         '
@@ -129,25 +129,25 @@
         '
         'MainMenu1
         '
-        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.FileMenuItem, Me.SetUpMenuItem, Me.ExecMenuItem, Me.MenuItem3, Me.HelpMenuItem})
+        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.FileMenuItem, Me.SetUpMenuItem, Me.ExecMenuItem, Me.ToolMenuItem, Me.HelpMenuItem})
         '
-        'MenuItem3
+        'ToolMenuItem
         '
-        Me.MenuItem3.Index = 3
-        Me.MenuItem3.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem4, Me.MenuItem5})
-        Me.MenuItem3.Text = "ツール(&T)"
+        Me.ToolMenuItem.Index = 3
+        Me.ToolMenuItem.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.OpenExcelMenuItem, Me.RunExcelMenuItem})
+        Me.ToolMenuItem.Text = "ツール(&T)"
         '
-        'MenuItem4
+        'OpenExcelMenuItem
         '
-        Me.MenuItem4.Index = 0
-        Me.MenuItem4.Shortcut = System.Windows.Forms.Shortcut.CtrlE
-        Me.MenuItem4.ShowShortcut = False
-        Me.MenuItem4.Text = "EXCELを開く(&E)"
+        Me.OpenExcelMenuItem.Index = 0
+        Me.OpenExcelMenuItem.Shortcut = System.Windows.Forms.Shortcut.CtrlE
+        Me.OpenExcelMenuItem.ShowShortcut = False
+        Me.OpenExcelMenuItem.Text = "EXCELを開く(&E)"
         '
-        'MenuItem5
+        'RunExcelMenuItem
         '
-        Me.MenuItem5.Index = 1
-        Me.MenuItem5.Text = "EXCELファイルを実行(&R)"
+        Me.RunExcelMenuItem.Index = 1
+        Me.RunExcelMenuItem.Text = "EXCELファイルを実行(&R)"
         '
         'EasyLoader
         '

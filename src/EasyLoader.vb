@@ -63,22 +63,22 @@ Public Class EasyLoader
 
     End Sub
 
-    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
+    Private Sub SendMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SendMenuItem.Click
         Dim DS As New download
         DS.ShowDialog()
     End Sub
 
-    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+    Private Sub SetTimeMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetTimeMenuItem.Click
         Dim DS As New SetTime
         DS.ShowDialog()
     End Sub
 
-    Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
+    Private Sub OpenExcelMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenExcelMenuItem.Click
         ' Shell returns without waiting, and throws if no file exists at this fixed path.
         Shell("C:\Program Files\Microsoft Office\OFFICE11\EXCEL.EXE", AppWinStyle.NormalFocus)
     End Sub
 
-    Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem5.Click
+    Private Sub RunExcelMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RunExcelMenuItem.Click
         Dim DS As New RunExcel
         DS.ShowDialog()
     End Sub

@@ -15,7 +15,7 @@ Public Class ExcelTests
     <Fact>
     Sub OpenExcelStartsExcel()
         Using main = StartMain()
-            main.MenuItem4.PerformClick()
+            main.OpenExcelMenuItem.PerformClick()
             Assert.Equal({"EXCEL"}, ExcelStarts())
         End Using
     End Sub
@@ -30,7 +30,7 @@ Public Class ExcelTests
                                       d.Button1.PerformClick()
                                       d.Button2.PerformClick()
                                   End Sub)
-            main.MenuItem5.PerformClick()
+            main.RunExcelMenuItem.PerformClick()
             Assert.Equal({"EXCEL " & book}, ExcelStarts())
         End Using
     End Sub

@@ -68,7 +68,7 @@ Public Class TerminalTests
                                       typed = Transfer(d.Run_dl, d.statustext)
                                       d.Button1.PerformClick()
                                   End Sub)
-            main.MenuItem1.PerformClick()
+            main.SendMenuItem.PerformClick()
             Assert.Equal("エラー", caption)
             Assert.Equal("成功しました", warned)
             Assert.Equal("成功しました", typed)
@@ -88,7 +88,7 @@ Public Class TerminalTests
                                      later = d.DateTimeNow.Text
                                      d.Button2.PerformClick()
                                  End Sub)
-            main.MenuItem2.PerformClick()
+            main.SetTimeMenuItem.PerformClick()
             Assert.Equal("成功しました", status)
             Assert.True(IO.File.Exists(clock))
             Assert.NotEqual(first, later)
