@@ -32,12 +32,10 @@ Public Class SetTime
 
     Private Sub Run_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Run.Click
         Pt_addr = PortAdress.Text
-        Dim st As String
-        st = "SETTIME"
         Dim fs As FileStream = File.OpenWrite("c:\$settime.txt")
         Dim sw As New StreamWriter(fs)
 
-        sw.WriteLine(st)
+        sw.WriteLine("SETTIME")
 
         sw.Flush()
 
