@@ -12,7 +12,7 @@ Public Class DelPTFileDialog
         Process1.StartInfo.FileName = "PTCOMM"
         Process1.StartInfo.Arguments = "/Exit /comport:" & comptno & " /ptaddr:" & PortAdress.Text & " /delete:" & PT630File.Text
         ' A status file left by an earlier call must not be read as this call's result.
-        System.IO.File.Delete("c:\$jgp.sts")
+        System.IO.File.Delete(StatusFile)
         Process1.Start()
     End Sub
 
@@ -25,14 +25,7 @@ Public Class DelPTFileDialog
     ''' </summary>
     Private Sub Process1_Exited(ByVal sender As Object, ByVal e As System.EventArgs) Handles Process1.Exited
         ' ステータスファイルから結果を取りだす
-        ' A status file that is missing or cannot be read counts as failure.
-        Dim res As String = ""
-        Try
-            Using sr As New System.IO.StreamReader("c:\$jgp.sts", System.Text.Encoding.Default)
-                res = sr.ReadToEnd()
-            End Using
-        Catch ex As System.IO.IOException
-        End Try
+        Dim res As String = ReadStatusFile()
         If res.IndexOf("SUCCESS") = -1 Then
             StatusText.Text = "失敗しました"
         Else

@@ -46,7 +46,7 @@ Public Class SetTime
         Process1.StartInfo.FileName = "PTCOMM"
         Process1.StartInfo.Arguments = "/Exit /comport:" + comptno + " /ptaddr:" + Pt_addr + " /BATCH:c:\$settime.txt"
         ' A status file left by an earlier call must not be read as this call's result.
-        File.Delete("c:\$jgp.sts")
+        File.Delete(StatusFile)
         Process1.Start()
 
 
@@ -57,14 +57,7 @@ Public Class SetTime
     ''' statustext may be updated directly.
     ''' </summary>
     Private Sub Process1_Exited(ByVal sender As Object, ByVal e As System.EventArgs) Handles Process1.Exited
-        Dim result As String = ""
-        ' A status file that is missing or cannot be read counts as failure.
-        Try
-            Using fs As New StreamReader("c:\$jgp.sts", System.Text.Encoding.Default)
-                result = fs.ReadToEnd()
-            End Using
-        Catch ex As IOException
-        End Try
+        Dim result As String = ReadStatusFile()
         If result.IndexOf("SUCCESS") = -1 Then
             statustext.Text = "失敗しました"
         Else

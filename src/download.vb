@@ -51,7 +51,7 @@ Public Class download
         Process1.StartInfo.Arguments = "/Exit /comport:" & Module1.comptno & " /ptaddr:" & Pt_addr & " /download:""" & Pc_file_name & """"
 
         ' A status file left by an earlier call must not be read as this call's result.
-        System.IO.File.Delete("c:\$jgp.sts")
+        System.IO.File.Delete(StatusFile)
         Process1.Start()
 
     End Sub
@@ -60,13 +60,7 @@ Public Class download
     ''' SynchronizingObject is the form, so this runs on the UI thread and may set statustext.
     ''' </summary>
     Private Sub Process1_Exited(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Process1.Exited
-        Dim body As String = ""
-        Try
-            Using sr As New System.IO.StreamReader("c:\$jgp.sts", System.Text.Encoding.Default)
-                body = sr.ReadToEnd()
-            End Using
-        Catch ex As System.IO.IOException
-        End Try
+        Dim body As String = ReadStatusFile()
 
         ' Only text containing "SUCCESS", case-sensitive, means success; an empty file, or one
         ' that is missing or cannot be read, means failure.

@@ -26,7 +26,7 @@ Public Class upload
         ' Values are joined with single spaces; the folder is quoted, as its path may hold spaces.
         Process1.StartInfo.Arguments = "/Exit /comport:" & comptno & " /ptaddr:" & Pt_addr & " /destdir:""" & destdir & """ /upload:" & Pt_file_name
         ' A status file left by an earlier call must not be read as this call's result.
-        System.IO.File.Delete("c:\$jgp.sts")
+        System.IO.File.Delete(StatusFile)
         Process1.Start()
     End Sub
 
@@ -87,15 +87,7 @@ Public Class upload
     ''' </summary>
     Private Sub Process1_Exited(ByVal sender As Object, ByVal e As System.EventArgs) Handles Process1.Exited
         ' ステータスファイルから結果を取りだす
-        Dim res As String = ""
-        Try
-            Using sr As New System.IO.StreamReader( _
-                "c:\$jgp.sts", _
-                System.Text.Encoding.Default)
-                res = sr.ReadToEnd()
-            End Using
-        Catch ex As System.IO.IOException
-        End Try
+        Dim res As String = ReadStatusFile()
         ' Any status text without the exact, case-sensitive word SUCCESS counts as failure,
         ' including an empty file and a status file that is missing or cannot be read.
         If res.IndexOf("SUCCESS") = -1 Then
